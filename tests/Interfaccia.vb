@@ -1,0 +1,88 @@
+Imports System.Reflection
+Imports System.Threading
+
+' Forms and My.Forms default instances belong to the thread that makes them: tests take turns.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms for one test on an STA thread of its own, pumps its messages and
+''' answers its message boxes, so that no test waits on a dialog.
+''' </summary>
+Friend Module Interfaccia
+
+    ''' <summary>Runs corpo on a new UI thread; what it throws fails the test.</summary>
+    Sub Esegui(ByVal corpo As Action)
+        Dim errore As Exception = Nothing
+        Dim filo As New Thread(Sub()
+                                   Try
+                                       corpo()
+                                   Catch ex As Exception
+                                       errore = ex
+                                   Finally
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           f.Dispose()
+                                       Next
+                                   End Try
+                               End Sub)
+        filo.SetApartmentState(ApartmentState.STA)
+        filo.Start()
+        If Not filo.Join(TimeSpan.FromMinutes(3)) Then
+            filo.Abort()
+            Throw New TimeoutException("the forms did not finish")
+        End If
+        If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
+    End Sub
+
+    ''' <summary>Pumps messages until condizione holds.</summary>
+    Sub Attendi(ByVal condizione As Func(Of Boolean), Optional ByVal secondi As Integer = 30)
+        Dim limite As Date = Now.AddSeconds(secondi)
+        Do Until condizione()
+            If Now > limite Then Throw New TimeoutException("condition not met in " & secondi & " s")
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Runs azione and answers every message box that it shows with the button named risposta;
+    ''' returns the messages in order.
+    ''' </summary>
+    Function Rispondi(ByVal azione As Action, Optional ByVal risposta As String = "OK") As List(Of String)
+        Dim messaggi As New List(Of String)
+        Dim visti As New HashSet(Of Form)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso visti.Add(f) Then
+                                           messaggi.Add(CStr(Campo(f, "msgbox_text")))
+                                           CType(Campo(f, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text = risposta).PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            azione()
+            Application.DoEvents()
+        Finally
+            timer.Dispose()
+        End Try
+        Return messaggi
+    End Function
+
+    ''' <summary>A private field of a form that has no public way to it.</summary>
+    Function Campo(ByVal oggetto As Object, ByVal nome As String) As Object
+        Return oggetto.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oggetto)
+    End Function
+
+    ''' <summary>
+    ''' Starts the program as My.Application does, from its splash: the countdown runs fast, then
+    ''' Prosegui opens the menu.
+    ''' </summary>
+    Function Avvia() As formMenu
+        My.MyProject.Forms.formSplash.Show()
+        My.MyProject.Forms.formSplash.Timer1.Interval = 1
+        Attendi(Function() My.MyProject.Forms.formSplash.btnAvanti.Visible)
+        My.MyProject.Forms.formSplash.btnAvanti.PerformClick()
+        Return My.MyProject.Forms.formMenu
+    End Function
+End Module
