@@ -50,6 +50,7 @@ Public Class formTest
         Catch
             MsgBox("Database non trovato o corrotto, reinstallare il software.", MsgBoxStyle.Exclamation, "RadioTest")
             Application.Exit()
+            Exit Sub
         End Try
 
         DstDomande1.Merge(DstDomande1)
