@@ -342,6 +342,8 @@ Public Class formTest
             e.HasMorePages = True
         Else
             e.HasMorePages = False
+            ' The next print starts again from the beginning of its text.
+            b = 0
         End If
     End Sub
 
