@@ -44,18 +44,20 @@ Friend Module Interfaccia
     End Sub
 
     ''' <summary>
-    ''' Runs azione and answers every message box that it shows with the button named risposta;
-    ''' returns the messages in order.
+    ''' Runs azione and answers every dialog that it shows (message boxes, the print dialog) with
+    ''' the button named risposta; returns the messages of the message boxes in order.
     ''' </summary>
     Function Rispondi(ByVal azione As Action, Optional ByVal risposta As String = "OK") As List(Of String)
         Dim messaggi As New List(Of String)
-        Dim visti As New HashSet(Of Form)
+        Dim letti As New HashSet(Of Form)
         Dim timer As New Windows.Forms.Timer With {.Interval = 20}
+        ' A button that can't be selected yet ignores the click, so it is clicked at each tick
+        ' while its dialog is up.
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso visti.Add(f) Then
-                                           messaggi.Add(CStr(Campo(f, "msgbox_text")))
-                                           CType(Campo(f, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text = risposta).PerformClick()
+                                       If f.Modal AndAlso f.Visible Then
+                                           If f.GetType().Name = "MessageBoxForm" AndAlso letti.Add(f) Then messaggi.Add(CStr(Campo(f, "msgbox_text")))
+                                           Pulsante(f, risposta).PerformClick()
                                        End If
                                    Next
                                End Sub
@@ -67,6 +69,15 @@ Friend Module Interfaccia
             timer.Dispose()
         End Try
         Return messaggi
+    End Function
+
+    Private Function Pulsante(ByVal contenitore As Control, ByVal testo As String) As Button
+        For Each c As Control In contenitore.Controls
+            If TypeOf c Is Button AndAlso c.Text = testo Then Return CType(c, Button)
+            Dim dentro = Pulsante(c, testo)
+            If dentro IsNot Nothing Then Return dentro
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>A private field of a form that has no public way to it.</summary>
