@@ -6,7 +6,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs the program's forms for one test on an STA thread of its own, pumps its messages and
-''' answers its message boxes, so that no test waits on a dialog.
+''' answers its dialogs, so that no test waits on one.
 ''' </summary>
 Friend Module Interfaccia
 
