@@ -16,15 +16,9 @@ Namespace Global.System.Data.OleDb
         Public Property ConnectionString As String
     End Class
 
+    ''' <summary>A parameter of the insert, update and delete commands, which no job runs.</summary>
     Public Class OleDbParameter
-        Public Property ParameterName As String
-        Public Property OleDbType As OleDbType
-        Public Property SourceColumn As String
-
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            ParameterName = name
-            OleDbType = dataType
-            Me.SourceColumn = sourceColumn
         End Sub
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal value As Object)
