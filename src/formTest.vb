@@ -42,7 +42,7 @@ Public Class formTest
     End Sub
 
 
-    Private Sub generaTest()
+    Private Function generaTest() As Boolean
         Dim c As Integer
         Try
             ' Fill the DataSet.
@@ -50,7 +50,7 @@ Public Class formTest
         Catch
             MsgBox("Database non trovato o corrotto, reinstallare il software.", MsgBoxStyle.Exclamation, "RadioTest")
             Application.Exit()
-            Exit Sub
+            Exit Function
         End Try
 
         DstDomande1.Merge(DstDomande1)
@@ -61,7 +61,7 @@ Public Class formTest
         If numeroRecord < 60 Then
             MsgBox("Il database non contiene record a sufficienza, reinstallare il software.", MsgBoxStyle.Exclamation, "RadioTest")
             Application.Exit()
-            Exit Sub
+            Exit Function
         End If
 
         generaDomandeCasuali(numeroRecord)
@@ -75,7 +75,8 @@ Public Class formTest
             test(c).rispostaEsatta = Me.DstDomande1.TBDomande(domande(c)).RispostaEsatta
             test(c).testoDomanda = Me.DstDomande1.TBDomande(domande(c)).Domanda
         Next c
-    End Sub
+        Return True
+    End Function
 
 
     Private Sub popolaDomanda()
@@ -104,8 +105,7 @@ Public Class formTest
 
         ' In print mode the answer buttons stay disabled and no question is shown.
         If print = True Then
-            Call generaTest()
-            Call stampaTest()
+            If generaTest() Then Call stampaTest()
 
         Else
             chkLearning.CheckState = CheckState.Unchecked
@@ -345,6 +345,8 @@ Public Class formTest
             ' The next print starts again from the beginning of its text.
             b = 0
         End If
+        printFont.Dispose()
+        fmt.Dispose()
     End Sub
 
     Private Sub formTest_Load1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
