@@ -5,8 +5,8 @@ Public Class formTest
     Dim domande(59) As Integer
     Dim domandaCorrente As Integer  'conterrà l'indice della domanda corrente del test (da 0 a 59)
     Dim learning As Boolean
-    Dim b As Integer 'contatore caratteri della stampa
-    Dim a As String 'lunghezza parametri esaminati dalla stampa del test
+    Dim caratteriStampati As Integer 'contatore caratteri della stampa
+    Dim lunghezzaTesto As Integer 'lunghezza parametri esaminati dalla stampa del test
 
 
     ''' <summary>
@@ -320,30 +320,32 @@ Public Class formTest
         Else
             printText = rchtDomande.Text + vbCrLf + vbCrLf + vbCrLf + vbCrLf + vbCrLf + vbCrLf + vbCrLf + vbCrLf + rchtRisposte.Text
         End If
-        a = Len(printText)
+        lunghezzaTesto = Len(printText)
         Dim rectB As New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
         Dim rect2B As New SizeF(e.MarginBounds.Width, e.MarginBounds.Height)
         fmt.Trimming = StringTrimming.Word
-        ' b and a are class fields, so the print offset carries over from one PrintPage call to
-        ' the next. LineLimit makes charsFitted count only whole lines. For example, if the first
-        ' page takes 2000 characters, the second page starts at Mid(printText, 2001).
-        e.Graphics.MeasureString(Mid(printText, b + 1), printFont, rect2B, fmt, charsFitted, linesFilled)
-        e.Graphics.DrawString(Mid(printText, b + 1), printFont, Brushes.Black, rectB, fmt)
-        If b = a Then
-            a = 0
-            b = 0
+        ' caratteriStampati and lunghezzaTesto are class fields, so the print offset carries over
+        ' from one PrintPage call to the next. LineLimit makes charsFitted count only whole lines.
+        ' For example, if the first page takes 2000 characters, the second page starts at
+        ' Mid(printText, 2001).
+        e.Graphics.MeasureString(Mid(printText, caratteriStampati + 1), printFont, rect2B, fmt, charsFitted, linesFilled)
+        e.Graphics.DrawString(Mid(printText, caratteriStampati + 1), printFont, Brushes.Black, rectB, fmt)
+        If caratteriStampati = lunghezzaTesto Then
+            lunghezzaTesto = 0
+            caratteriStampati = 0
             charsFitted = 0
             linesFilled = 0
         End If
-        b += charsFitted
+        caratteriStampati += charsFitted
 
-        ' Another page is requested until the offset reaches the full text length held in a.
-        If b < a Then
+        ' Another page is requested until the offset reaches the full text length held in
+        ' lunghezzaTesto.
+        If caratteriStampati < lunghezzaTesto Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
             ' The next print starts again from the beginning of its text.
-            b = 0
+            caratteriStampati = 0
         End If
         printFont.Dispose()
         fmt.Dispose()

@@ -10,7 +10,7 @@ Public Class StampaTest
         Dim pagine As New PreviewPrintController()
         test.PrintDocument1.PrintController = pagine
         Dim lunghezza = 0
-        Dim misura As PrintPageEventHandler = Sub(s, e) lunghezza = CInt(Campo(test, "a"))
+        Dim misura As PrintPageEventHandler = Sub(s, e) lunghezza = CInt(Campo(test, "lunghezzaTesto"))
         AddHandler test.PrintDocument1.PrintPage, misura
         Assert.Empty(Rispondi(Sub() menu.btnStampaTest.PerformClick()))
         RemoveHandler test.PrintDocument1.PrintPage, misura
