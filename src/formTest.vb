@@ -30,7 +30,6 @@ Public Class formTest
         ' generaTest checks that before calling.
         While (c < 60)
             i = Int(numeroRecord * Rnd())
-            i = Int(numeroRecord * Rnd())
             If comparatore(i) <> 1 Then
                 comparatore(i) = 1
                 domande(c) = i
