@@ -16,7 +16,7 @@ Namespace Global.System.Data.OleDb
         Public Property ConnectionString As String
     End Class
 
-    ''' <summary>A parameter of the insert, update and delete commands, which no job runs.</summary>
+    ''' <summary>A parameter of the insert, update and delete commands, which the program never runs.</summary>
     Public Class OleDbParameter
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
         End Sub
